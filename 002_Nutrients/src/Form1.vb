@@ -1,0 +1,320 @@
+Imports System.IO
+Public Class Form1
+    ''' <summary>
+    ''' Upper bound 10 gives slots 0 to 10, so each meal holds 11 items. Each count below is the
+    ''' next free slot in its array.
+    ''' </summary>
+    Dim Breakfast(10) As Food
+    Dim Lunch(10) As Food
+    Dim Dinner(10) As Food
+    Dim Snack(10) As Food
+    Dim Breakcnt As Integer = 0
+    Dim Lunchcnt As Integer = 0
+    Dim Dinnercnt As Integer = 0
+    Dim Snackcnt As Integer = 0
+    ''' <summary>
+    ''' Seven totals, in the order of NutrientType: calories, carbohydrates, fiber, saturated, mono
+    ''' and poly fat, cholesterol.
+    ''' </summary>
+    Dim BreakfastTotals(6) As Double
+    Dim LunchTotals(6) As Double
+    Dim DinnerTotals(6) As Double
+    Dim SnackTotals(6) As Double
+    Dim DayTotals(6) As Double
+
+    Private Sub ABBREVBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+
+        Me.Validate()
+        Me.ABBREVBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Sr23DataSet)
+
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.ABBREVTableAdapter.Fill(Me.Sr23DataSet.ABBREV)
+
+
+        ' Date part only. This text also heads the saved CSV.
+        txtDate.Text = Now.Date
+
+
+    End Sub
+
+
+    Private Sub ABBREVBindingNavigatorSaveItem_Click_1(sender As Object, e As EventArgs)
+        Me.Validate()
+        Me.ABBREVBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Sr23DataSet)
+
+    End Sub
+    Private Sub btnChangeWt_Click(sender As Object, e As EventArgs) Handles btnChangeWt.Click
+
+        ' The text boxes are bound to the current row, so saving after scaling could write the
+        ' scaled numbers back to the database. Nothing here shows the button again.
+        ABBREVBindingNavigatorSaveItem.Visible = False
+        ' Each press scales whatever the boxes show now, so a second press compounds the first.
+        Try
+            ' All parsing happens before any text box is written. Bad or empty input leaves every
+            ' value unchanged and never reaches AddButtonsOn.
+            Dim ChangeWt As Double = Convert.ToDouble(txtChangeWt.Text)
+            Dim GmWt As Double = Convert.ToDouble(GmWt_1TextBox.Text)
+            Dim Calories As Double = Convert.ToDouble(Energ_KcalTextBox.Text)
+            Dim Carbos As Double = Convert.ToDouble(CarbohydrtTextBox.Text)
+            Dim Fiber As Double = Convert.ToDouble(Fiber_TDTextBox.Text)
+            Dim FatSat As Double = Convert.ToDouble(FA_SatTextBox.Text)
+            Dim FatMono As Double = Convert.ToDouble(FA_MonoTextBox.Text)
+            Dim FatPoly As Double = Convert.ToDouble(FA_PolyTextBox.Text)
+            Dim Cholesterol As Double = Convert.ToDouble(CholestrlTextBox.Text)
+
+            ' Database values are per 100 g, so each is scaled by the fraction times the standard
+            ' weight over 100. Example: 52 kcal, fraction 0.5, GmWt 182 gives 52 * 0.5 * 182 / 100
+            ' = 47.32.
+            Calories = Calories * ChangeWt * GmWt / 100.0
+            Energ_KcalTextBox.Text = Calories
+
+            Carbos = Carbos * ChangeWt * GmWt / 100.0
+            CarbohydrtTextBox.Text = Carbos
+
+            Fiber = Fiber * ChangeWt * GmWt / 100.0
+            Fiber_TDTextBox.Text = Fiber
+
+            FatSat = FatSat * ChangeWt * GmWt / 100.0
+            FA_SatTextBox.Text = FatSat
+
+            FatMono = FatMono * ChangeWt * GmWt / 100.0
+            FA_MonoTextBox.Text = FatMono
+
+            FatPoly = FatPoly * ChangeWt * GmWt / 100.0
+            FA_PolyTextBox.Text = FatPoly
+
+            Cholesterol = Cholesterol * ChangeWt * GmWt / 100.0
+            CholestrlTextBox.Text = Cholesterol
+
+            ' The add buttons appear only after a successful scaling. Picking another food hides
+            ' them again.
+            AddButtonsOn()
+
+        Catch ex As Exception
+            MessageBox.Show("Enter a fraction of GmWtDesc. If any textboxes are empty, put in zeros")
+
+        End Try
+
+    End Sub
+    Private Sub AddButtonsOn()
+
+        btnBreakfast.Visible = True
+        btnLunch.Visible = True
+        btnDinner.Visible = True
+        btnSnack.Visible = True
+    End Sub
+
+    Private Sub AddButtonOff()
+
+        btnBreakfast.Visible = False
+        btnLunch.Visible = False
+        btnDinner.Visible = False
+        btnSnack.Visible = False
+
+
+    End Sub
+    Private Sub btnBreakfast_Click(sender As Object, e As EventArgs) Handles btnBreakfast.Click
+
+        ' Commas in the description become colons so the CSV row keeps its column count. The
+        ' nutrient values stored are the scaled ones on screen.
+        Breakfast(Breakcnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
+        txtBreakfast.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
+        Breakcnt = Breakcnt + 1
+        ' Clearing the fraction means the next item needs a new one before ChangeWeight succeeds.
+        txtChangeWt.Text = ""
+
+    End Sub
+
+    Private Sub btnLunch_Click(sender As Object, e As EventArgs) Handles btnLunch.Click
+
+        Lunch(Lunchcnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
+        txtLunch.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
+        Lunchcnt = Lunchcnt + 1
+        txtChangeWt.Text = ""
+
+    End Sub
+
+    Private Sub btnDinner_Click(sender As Object, e As EventArgs) Handles btnDinner.Click
+
+        Dinner(Dinnercnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
+        txtDinner.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
+        Dinnercnt = Dinnercnt + 1
+        txtChangeWt.Text = ""
+
+    End Sub
+
+    Private Sub btnSnack_Click(sender As Object, e As EventArgs) Handles btnSnack.Click
+
+        Snack(Snackcnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
+        txtSnack.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
+        Snackcnt = Snackcnt + 1
+        txtChangeWt.Text = ""
+
+    End Sub
+
+    Private Sub SaveToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem1.Click
+
+        SaveFD.InitialDirectory = "C:\Users\Sample\Documents"
+        SaveFD.Filter = "Text Files|*.csv"
+        If SaveFD.ShowDialog() <> DialogResult.OK Then Exit Sub
+
+        ' Meal totals are zeroed on each save so that saving twice does not double them. DayTotals
+        ' needs no reset because it is overwritten in full below.
+        Dim indexer As Integer
+        For indexer = 0 To 6
+            BreakfastTotals(indexer) = 0
+            LunchTotals(indexer) = 0
+            DinnerTotals(indexer) = 0
+            SnackTotals(indexer) = 0
+        Next indexer
+
+        Dim filename As String = SaveFD.FileName
+        Dim fs As New System.IO.StreamWriter(filename)
+        Try
+
+            fs.WriteLine("Date is" & txtDate.Text)
+            fs.WriteLine("Description, GramWeight, Calories, Carbohydrates, Fiber, FatSat, FatMono, FatPoly, Cholesterol")
+
+
+
+            fs.WriteLine("Breakfast")
+            ' A meal with no items writes no rows and no totals line. Its zero totals still feed
+            ' the day totals.
+            If (Breakcnt <> 0) Then
+                ' Nothing converts to 0 for Integer, so the loop runs from the first slot to the
+                ' last filled one.
+                For index As Integer = Nothing To (Breakcnt - 1)
+
+                    fs.WriteLine(Breakfast(index).GetDescription.ToString + ", " + Breakfast(index).GetGMWeight.ToString + ", " + Breakfast(index).GetKCal.ToString + ", " + Breakfast(index).GetCarbohyrdates.ToString + ", " + Breakfast(index).GetFiber.ToString + ", " + Breakfast(index).GetFatSat.ToString + ", " + Breakfast(index).GetFatMono.ToString + ", " + Breakfast(index).GetFatPoly.ToString + ", " + Breakfast(index).GetCholesterol.ToString)
+                    BreakfastTotals(0) += Breakfast(index).GetKCal
+                    BreakfastTotals(1) += Breakfast(index).GetCarbohyrdates
+                    BreakfastTotals(2) += Breakfast(index).GetFiber
+                    BreakfastTotals(3) += Breakfast(index).GetFatSat
+                    BreakfastTotals(4) += Breakfast(index).GetFatMono
+                    BreakfastTotals(5) += Breakfast(index).GetFatPoly
+                    BreakfastTotals(6) += Breakfast(index).GetCholesterol
+
+                Next index
+
+                'Add Breakfast Totals to CSV File
+
+                fs.WriteLine("BreakfastTotals,, " + BreakfastTotals(0).ToString + ", " + BreakfastTotals(1).ToString + ", " + BreakfastTotals(2).ToString + ", " + BreakfastTotals(3).ToString + ", " + BreakfastTotals(4).ToString + ", " + BreakfastTotals(5).ToString + ", " + BreakfastTotals(6).ToString)
+
+            End If
+
+
+            If (Lunchcnt <> 0) Then
+                For index As Integer = Nothing To (Lunchcnt - 1)
+
+                    fs.WriteLine(Lunch(index).GetDescription.ToString + ", " + Lunch(index).GetGMWeight.ToString + ", " + Lunch(index).GetKCal.ToString + ", " + Lunch(index).GetCarbohyrdates.ToString + ", " + Lunch(index).GetFiber.ToString + ", " + Lunch(index).GetFatSat.ToString + ", " + Lunch(index).GetFatMono.ToString + ", " + Lunch(index).GetFatPoly.ToString + ", " + Lunch(index).GetCholesterol.ToString)
+                    LunchTotals(0) += Lunch(index).GetKCal
+                    LunchTotals(1) += Lunch(index).GetCarbohyrdates
+                    LunchTotals(2) += Lunch(index).GetFiber
+                    LunchTotals(3) += Lunch(index).GetFatSat
+                    LunchTotals(4) += Lunch(index).GetFatMono
+                    LunchTotals(5) += Lunch(index).GetFatPoly
+                    LunchTotals(6) += Lunch(index).GetCholesterol
+
+                Next index
+                'Add Lunch Totals to CSV FIle
+
+                fs.WriteLine("LunchTotals,, " + LunchTotals(0).ToString + ", " + LunchTotals(1).ToString + ", " + LunchTotals(2).ToString + ", " + LunchTotals(3).ToString + ", " + LunchTotals(4).ToString + ", " + LunchTotals(5).ToString + ", " + LunchTotals(6).ToString)
+            End If
+
+            If (Dinnercnt <> 0) Then
+                For index As Integer = Nothing To (Dinnercnt - 1)
+
+                    fs.WriteLine(Dinner(index).GetDescription.ToString + ", " + Dinner(index).GetGMWeight.ToString + ", " + Dinner(index).GetKCal.ToString + ", " + Dinner(index).GetCarbohyrdates.ToString + ", " + Dinner(index).GetFiber.ToString + ", " + Dinner(index).GetFatSat.ToString + ", " + Dinner(index).GetFatMono.ToString + ", " + Dinner(index).GetFatPoly.ToString + ", " + Dinner(index).GetCholesterol.ToString)
+                    DinnerTotals(0) += Dinner(index).GetKCal
+                    DinnerTotals(1) += Dinner(index).GetCarbohyrdates
+                    DinnerTotals(2) += Dinner(index).GetFiber
+                    DinnerTotals(3) += Dinner(index).GetFatSat
+                    DinnerTotals(4) += Dinner(index).GetFatMono
+                    DinnerTotals(5) += Dinner(index).GetFatPoly
+                    DinnerTotals(6) += Dinner(index).GetCholesterol
+
+                Next index
+                'Add Dinner Totals to CSV File
+
+                fs.WriteLine("DinnerTotals,, " + DinnerTotals(0).ToString + ", " + DinnerTotals(1).ToString + ", " + DinnerTotals(2).ToString + ", " + DinnerTotals(3).ToString + ", " + DinnerTotals(4).ToString + ", " + DinnerTotals(5).ToString + ", " + DinnerTotals(6).ToString)
+
+            End If
+
+            If (Snackcnt <> 0) Then
+                For index As Integer = Nothing To (Snackcnt - 1)
+
+                    fs.WriteLine(Snack(index).GetDescription.ToString + ", " + Snack(index).GetGMWeight.ToString + ", " + Snack(index).GetKCal.ToString + ", " + Snack(index).GetCarbohyrdates.ToString + ", " + Snack(index).GetFiber.ToString + ", " + Snack(index).GetFatSat.ToString + ", " + Snack(index).GetFatMono.ToString + ", " + Snack(index).GetFatPoly.ToString + ", " + Snack(index).GetCholesterol.ToString)
+                    SnackTotals(0) += Snack(index).GetKCal
+                    SnackTotals(1) += Snack(index).GetCarbohyrdates
+                    SnackTotals(2) += Snack(index).GetFiber
+                    SnackTotals(3) += Snack(index).GetFatSat
+                    SnackTotals(4) += Snack(index).GetFatMono
+                    SnackTotals(5) += Snack(index).GetFatPoly
+                    SnackTotals(6) += Snack(index).GetCholesterol
+
+                Next index
+                'Add Snack Totals to CSV File
+
+                fs.WriteLine("SnackTotals,, " + SnackTotals(0).ToString + ", " + SnackTotals(1).ToString + ", " + SnackTotals(2).ToString + ", " + SnackTotals(3).ToString + ", " + SnackTotals(4).ToString + ", " + SnackTotals(5).ToString + ", " + SnackTotals(6).ToString)
+
+            End If
+
+            For index2 As Integer = Nothing To 6
+
+                DayTotals(index2) = BreakfastTotals(index2) + LunchTotals(index2) + DinnerTotals(index2) + SnackTotals(index2)
+
+            Next index2
+
+            ' The empty second field leaves GramWeight blank, so each total lines up under its
+            ' header column.
+            fs.WriteLine("DayTotals,, " + DayTotals(0).ToString + ", " + DayTotals(1).ToString + ", " + DayTotals(2).ToString + ", " + DayTotals(3).ToString + ", " + DayTotals(4).ToString + ", " + DayTotals(5).ToString + ", " + DayTotals(6).ToString)
+
+
+        Catch ex As Exception
+
+        End Try
+        ' Close sits after the Try, so the file is closed even when a write throws part way.
+        fs.Close()
+
+    End Sub
+
+
+    Private Sub cmbDescription_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDescription.SelectedIndexChanged
+
+
+        ' A new selection reloads the bound boxes with unscaled values, so adding stays off until
+        ' ChangeWeight runs again.
+        AddButtonOff()
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Validate and EndEdit commit pending edits in the bound controls and the current row, so
+    ''' UpdateAll sees them.
+    ''' </summary>
+    Private Sub ABBREVBindingNavigatorSaveItem_Click_2(sender As Object, e As EventArgs) Handles ABBREVBindingNavigatorSaveItem.Click
+
+        Me.Validate()
+        Me.ABBREVBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Sr23DataSet)
+
+    End Sub
+
+    ''' <summary>
+    ''' The values match the indexes used in the totals arrays.
+    ''' </summary>
+    Public Enum NutrientType As Integer
+        Calories = 0
+        Carbohydrates = 1
+        Fiber = 2
+        FatSat = 3
+        FatMono = 4
+        FatPoly = 5
+        Cholesterol = 6
+    End Enum
+End Class
