@@ -188,7 +188,6 @@ Partial Class Form1
         '
         Me.ABBREVBindingSource.DataMember = "ABBREV"
         Me.ABBREVBindingSource.DataSource = Me.Sr23DataSet
-        Me.ABBREVBindingSource.Sort = "Shrt_Desc"
         '
         'ABBREVTableAdapter
         '
@@ -581,7 +580,7 @@ Partial Class Form1
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1180, 766)
         Me.Controls.Add(Me.ABBREVBindingNavigator)
@@ -627,6 +626,7 @@ Partial Class Form1
         Me.Text = "Nutrient Log"
         CType(Me.Sr23DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ABBREVBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ABBREVBindingSource.Sort = "Shrt_Desc"
         CType(Me.Sr23DataSetBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()

@@ -294,12 +294,12 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Validate and EndEdit commit pending edits in the bound controls and the current row, so
+    ''' ValidateChildren and EndEdit commit pending edits in the bound controls and the current row, so
     ''' UpdateAll sees them.
     ''' </summary>
     Private Sub ABBREVBindingNavigatorSaveItem_Click_2(sender As Object, e As EventArgs) Handles ABBREVBindingNavigatorSaveItem.Click
 
-        Me.Validate()
+        Me.ValidateChildren()
         Me.ABBREVBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Sr23DataSet)
 
