@@ -1,8 +1,8 @@
 Imports System.IO
 Public Class Form1
     ''' <summary>
-    ''' Upper bound 10 gives slots 0 to 10, so each meal holds 11 items. Each count below is the
-    ''' next free slot in its array.
+    ''' Upper bound 10 gives slots 0 to 10 to start with; an add that finds them full grows the
+    ''' array by one. Each count below is the next free slot in its array.
     ''' </summary>
     Dim Breakfast(10) As Food
     Dim Lunch(10) As Food
@@ -90,8 +90,8 @@ Public Class Form1
             Cholesterol = Cholesterol * ChangeWt * GmWt / 100.0
             CholestrlTextBox.Text = Cholesterol
 
-            ' The add buttons appear only after a successful scaling. Picking another food hides
-            ' them again.
+            ' The add buttons appear only after a successful scaling. Picking another food, or
+            ' adding this one, hides them again.
             AddButtonsOn()
 
         Catch ex As Exception
@@ -121,38 +121,46 @@ Public Class Form1
 
         ' Commas in the description become colons so the CSV row keeps its column count. The
         ' nutrient values stored are the scaled ones on screen.
+        If Breakcnt > UBound(Breakfast) Then ReDim Preserve Breakfast(Breakcnt)
         Breakfast(Breakcnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
         txtBreakfast.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
         Breakcnt = Breakcnt + 1
         ' Clearing the fraction means the next item needs a new one before ChangeWeight succeeds.
         txtChangeWt.Text = ""
+        AddButtonOff()
 
     End Sub
 
     Private Sub btnLunch_Click(sender As Object, e As EventArgs) Handles btnLunch.Click
 
+        If Lunchcnt > UBound(Lunch) Then ReDim Preserve Lunch(Lunchcnt)
         Lunch(Lunchcnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
         txtLunch.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
         Lunchcnt = Lunchcnt + 1
         txtChangeWt.Text = ""
+        AddButtonOff()
 
     End Sub
 
     Private Sub btnDinner_Click(sender As Object, e As EventArgs) Handles btnDinner.Click
 
+        If Dinnercnt > UBound(Dinner) Then ReDim Preserve Dinner(Dinnercnt)
         Dinner(Dinnercnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
         txtDinner.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
         Dinnercnt = Dinnercnt + 1
         txtChangeWt.Text = ""
+        AddButtonOff()
 
     End Sub
 
     Private Sub btnSnack_Click(sender As Object, e As EventArgs) Handles btnSnack.Click
 
+        If Snackcnt > UBound(Snack) Then ReDim Preserve Snack(Snackcnt)
         Snack(Snackcnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
         txtSnack.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
         Snackcnt = Snackcnt + 1
         txtChangeWt.Text = ""
+        AddButtonOff()
 
     End Sub
 
@@ -173,8 +181,9 @@ Public Class Form1
         Next indexer
 
         Dim filename As String = SaveFD.FileName
-        Dim fs As New System.IO.StreamWriter(filename)
+        Dim fs As System.IO.StreamWriter = Nothing
         Try
+            fs = New System.IO.StreamWriter(filename)
 
             fs.WriteLine("Date is" & txtDate.Text)
             fs.WriteLine("Description, GramWeight, Calories, Carbohydrates, Fiber, FatSat, FatMono, FatPoly, Cholesterol")
@@ -207,6 +216,7 @@ Public Class Form1
             End If
 
 
+            fs.WriteLine("Lunch")
             If (Lunchcnt <> 0) Then
                 For index As Integer = Nothing To (Lunchcnt - 1)
 
@@ -225,6 +235,7 @@ Public Class Form1
                 fs.WriteLine("LunchTotals,, " + LunchTotals(0).ToString + ", " + LunchTotals(1).ToString + ", " + LunchTotals(2).ToString + ", " + LunchTotals(3).ToString + ", " + LunchTotals(4).ToString + ", " + LunchTotals(5).ToString + ", " + LunchTotals(6).ToString)
             End If
 
+            fs.WriteLine("Dinner")
             If (Dinnercnt <> 0) Then
                 For index As Integer = Nothing To (Dinnercnt - 1)
 
@@ -244,6 +255,7 @@ Public Class Form1
 
             End If
 
+            fs.WriteLine("Snack")
             If (Snackcnt <> 0) Then
                 For index As Integer = Nothing To (Snackcnt - 1)
 
@@ -275,10 +287,10 @@ Public Class Form1
 
 
         Catch ex As Exception
-
+            MessageBox.Show("The day could not be saved: " & ex.Message)
         End Try
         ' Close sits after the Try, so the file is closed even when a write throws part way.
-        fs.Close()
+        If fs IsNot Nothing Then fs.Close()
 
     End Sub
 

@@ -11,6 +11,9 @@ Public Class Form1Tests
     Private ReadOnly form As Form1
 
     Public Sub New()
+        ' Mono's file dialog opens on the desktop folder once the folder that it last used is gone,
+        ' and takes no file name while that folder is missing.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Directory.CreateDirectory(dataDirectory)
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sr23.db"), Path.Combine(dataDirectory, "sr23.db"))
         AppDomain.CurrentDomain.SetData("DataDirectory", dataDirectory)
@@ -75,7 +78,15 @@ Public Class Form1Tests
             meal.Item1.PerformClick()
             Assert.Equal("BANANAS,RAW" & vbCrLf, meal.Item2.Text)
             Assert.Equal("", form.txtChangeWt.Text)
+            Assert.False(AnyAddButtonShown())
         Next
+
+        ' Past the first 11 slots of a meal.
+        For count = 2 To 12
+            ScaleFood("BANANAS,RAW", "1")
+            form.btnSnack.PerformClick()
+        Next
+        Assert.Equal(12, form.txtSnack.Lines.Count(Function(line) line = "BANANAS,RAW"))
     End Sub
 
     <Fact>
@@ -100,9 +111,24 @@ Public Class Form1Tests
                       "APPLES:RAW:WITH SKIN, 91, 47.32, 12.5671, 2.184, 0.02548, 0.00637, 0.04641, 0",
                       "BANANAS:RAW, 118, 105.02, 26.9512, 3.068, 0.13216, 0.03776, 0.08614, 0",
                       "BreakfastTotals,, 152.34, 39.5183, 5.252, 0.15764, 0.04413, 0.13255, 0",
+                      "Lunch",
+                      "Dinner",
                       "EGG:WHL:RAW:FRSH, 100, 143, 0.72, 0, 3.126, 3.658, 1.911, 372",
                       "DinnerTotals,, 143, 0.72, 0, 3.126, 3.658, 1.911, 372",
+                      "Snack",
                       "DayTotals,, 295.34, 40.2383, 5.252, 3.28364, 3.70213, 2.04355, 372"}, File.ReadAllLines(csv))
+
+        ' The chosen file is held open by another program: once overwriting is confirmed, a
+        ' message in place of a crash.
+        Using File.Open(csv, FileMode.Open, FileAccess.Read, FileShare.None)
+            Assert.True(AnswerDialog(AddressOf form.SaveToolStripMenuItem1.PerformClick,
+                                     Sub(dialog)
+                                         dialog.ActiveControl.Text = csv
+                                         dialog.AcceptButton.PerformClick()
+                                     End Sub,
+                                     Sub(dialog) dialog.AcceptButton.PerformClick(),
+                                     Sub(dialog) dialog.Close()))
+        End Using
     End Sub
 
     <Fact>
@@ -162,23 +188,34 @@ Public Class Form1Tests
     End Function
 
     ''' <summary>
-    ''' Runs act, which opens a modal dialog, and answers that dialog from a timer on this thread.
-    ''' Returns whether a dialog was met.
+    ''' Runs act, which opens modal dialogs one after another, and answers each in turn from timers
+    ''' on this thread. Returns whether every answer met its dialog.
     ''' </summary>
-    Private Function AnswerDialog(act As Action, answer As Action(Of Form)) As Boolean
-        Dim met As Boolean = False
-        Using timer As New Timer With {.Interval = 100}
-            AddHandler timer.Tick, Sub()
-                                       Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open IsNot form AndAlso open.Visible)
-                                       If dialog IsNot Nothing Then
-                                           timer.Stop()
-                                           met = True
-                                           answer(dialog)
-                                       End If
-                                   End Sub
-            timer.Start()
-            act()
-        End Using
-        Return met
+    Private Function AnswerDialog(act As Action, ParamArray answers As Action(Of Form)()) As Boolean
+        Dim met As Integer = 0
+        Dim answered As New List(Of Form) From {form}
+        Dim timers As New List(Of Timer)
+        Dim watch As Action = Nothing
+        watch = Sub()
+                    Dim timer As New Timer With {.Interval = 100}
+                    timers.Add(timer)
+                    AddHandler timer.Tick, Sub()
+                                               Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) Not answered.Contains(open) AndAlso open.Visible)
+                                               If dialog IsNot Nothing Then
+                                                   timer.Stop()
+                                                   answered.Add(dialog)
+                                                   met += 1
+                                                   Dim answer = answers(met - 1)
+                                                   ' A new timer watches for the next dialog, as this tick lasts as long as any dialog that the answer opens.
+                                                   If met < answers.Length Then watch()
+                                                   answer(dialog)
+                                               End If
+                                           End Sub
+                    timer.Start()
+                End Sub
+        watch()
+        act()
+        timers.ForEach(Sub(timer) timer.Dispose())
+        Return met = answers.Length
     End Function
 End Class
