@@ -98,12 +98,12 @@ Public Class Form1Tests
         ScaleFood("EGG,WHL,RAW,FRSH", "2")
         form.btnDinner.PerformClick()
         Dim csv As String = Path.Combine(dataDirectory, "day.csv")
+        Dim chooseCsv As Action(Of Form) = Sub(dialog)
+                                               dialog.ActiveControl.Text = csv
+                                               dialog.AcceptButton.PerformClick()
+                                           End Sub
 
-        Assert.True(AnswerDialog(AddressOf form.SaveToolStripMenuItem1.PerformClick,
-                                 Sub(dialog)
-                                     dialog.ActiveControl.Text = csv
-                                     dialog.AcceptButton.PerformClick()
-                                 End Sub))
+        Assert.True(AnswerDialog(AddressOf form.SaveToolStripMenuItem1.PerformClick, chooseCsv))
 
         Assert.Equal({"Date is" & form.txtDate.Text,
                       "Description, GramWeight, Calories, Carbohydrates, Fiber, FatSat, FatMono, FatPoly, Cholesterol",
@@ -121,11 +121,7 @@ Public Class Form1Tests
         ' The chosen file is held open by another program: once overwriting is confirmed, a
         ' message in place of a crash.
         Using File.Open(csv, FileMode.Open, FileAccess.Read, FileShare.None)
-            Assert.True(AnswerDialog(AddressOf form.SaveToolStripMenuItem1.PerformClick,
-                                     Sub(dialog)
-                                         dialog.ActiveControl.Text = csv
-                                         dialog.AcceptButton.PerformClick()
-                                     End Sub,
+            Assert.True(AnswerDialog(AddressOf form.SaveToolStripMenuItem1.PerformClick, chooseCsv,
                                      Sub(dialog) dialog.AcceptButton.PerformClick(),
                                      Sub(dialog) dialog.Close()))
         End Using
