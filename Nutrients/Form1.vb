@@ -123,7 +123,7 @@ Public Class Form1
         ' nutrient values stored are the scaled ones on screen.
         If Breakcnt > UBound(Breakfast) Then ReDim Preserve Breakfast(Breakcnt)
         Breakfast(Breakcnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
-        txtBreakfast.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
+        txtBreakfast.AppendText(cmbDescription.Text & vbCrLf)
         Breakcnt = Breakcnt + 1
         ' Clearing the fraction means the next item needs a new one before ChangeWeight succeeds.
         txtChangeWt.Text = ""
@@ -135,7 +135,7 @@ Public Class Form1
 
         If Lunchcnt > UBound(Lunch) Then ReDim Preserve Lunch(Lunchcnt)
         Lunch(Lunchcnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
-        txtLunch.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
+        txtLunch.AppendText(cmbDescription.Text & vbCrLf)
         Lunchcnt = Lunchcnt + 1
         txtChangeWt.Text = ""
         AddButtonOff()
@@ -146,7 +146,7 @@ Public Class Form1
 
         If Dinnercnt > UBound(Dinner) Then ReDim Preserve Dinner(Dinnercnt)
         Dinner(Dinnercnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
-        txtDinner.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
+        txtDinner.AppendText(cmbDescription.Text & vbCrLf)
         Dinnercnt = Dinnercnt + 1
         txtChangeWt.Text = ""
         AddButtonOff()
@@ -157,7 +157,7 @@ Public Class Form1
 
         If Snackcnt > UBound(Snack) Then ReDim Preserve Snack(Snackcnt)
         Snack(Snackcnt) = New Food(cmbDescription.Text.Replace(",", ":"), Convert.ToDouble(GmWt_1TextBox.Text), GmWt_Desc1TextBox.Text, Convert.ToDouble(Energ_KcalTextBox.Text), Convert.ToDouble(CarbohydrtTextBox.Text), Convert.ToDouble(Fiber_TDTextBox.Text), Convert.ToDouble(FA_SatTextBox.Text), Convert.ToDouble(FA_MonoTextBox.Text), Convert.ToDouble(FA_PolyTextBox.Text), Convert.ToDouble(CholestrlTextBox.Text), Convert.ToDouble(txtChangeWt.Text))
-        txtSnack.AppendText(cmbDescription.Text & Chr(13) & Chr(10))
+        txtSnack.AppendText(cmbDescription.Text & vbCrLf)
         Snackcnt = Snackcnt + 1
         txtChangeWt.Text = ""
         AddButtonOff()
@@ -180,10 +180,9 @@ Public Class Form1
             SnackTotals(indexer) = 0
         Next indexer
 
-        Dim filename As String = SaveFD.FileName
         Dim fs As System.IO.StreamWriter = Nothing
         Try
-            fs = New System.IO.StreamWriter(filename)
+            fs = New System.IO.StreamWriter(SaveFD.FileName)
 
             fs.WriteLine("Date is" & txtDate.Text)
             fs.WriteLine("Description, GramWeight, Calories, Carbohydrates, Fiber, FatSat, FatMono, FatPoly, Cholesterol")
@@ -194,11 +193,10 @@ Public Class Form1
             ' A meal with no items writes no rows and no totals line. Its zero totals still feed
             ' the day totals.
             If (Breakcnt <> 0) Then
-                ' Nothing converts to 0 for Integer, so the loop runs from the first slot to the
-                ' last filled one.
-                For index As Integer = Nothing To (Breakcnt - 1)
+                ' The loop runs from the first slot to the last filled one.
+                For index As Integer = 0 To (Breakcnt - 1)
 
-                    fs.WriteLine(Breakfast(index).GetDescription.ToString + ", " + Breakfast(index).GetGMWeight.ToString + ", " + Breakfast(index).GetKCal.ToString + ", " + Breakfast(index).GetCarbohyrdates.ToString + ", " + Breakfast(index).GetFiber.ToString + ", " + Breakfast(index).GetFatSat.ToString + ", " + Breakfast(index).GetFatMono.ToString + ", " + Breakfast(index).GetFatPoly.ToString + ", " + Breakfast(index).GetCholesterol.ToString)
+                    fs.WriteLine(Breakfast(index).GetDescription + ", " + Breakfast(index).GetGMWeight.ToString + ", " + Breakfast(index).GetKCal.ToString + ", " + Breakfast(index).GetCarbohyrdates.ToString + ", " + Breakfast(index).GetFiber.ToString + ", " + Breakfast(index).GetFatSat.ToString + ", " + Breakfast(index).GetFatMono.ToString + ", " + Breakfast(index).GetFatPoly.ToString + ", " + Breakfast(index).GetCholesterol.ToString)
                     BreakfastTotals(0) += Breakfast(index).GetKCal
                     BreakfastTotals(1) += Breakfast(index).GetCarbohyrdates
                     BreakfastTotals(2) += Breakfast(index).GetFiber
@@ -218,9 +216,9 @@ Public Class Form1
 
             fs.WriteLine("Lunch")
             If (Lunchcnt <> 0) Then
-                For index As Integer = Nothing To (Lunchcnt - 1)
+                For index As Integer = 0 To (Lunchcnt - 1)
 
-                    fs.WriteLine(Lunch(index).GetDescription.ToString + ", " + Lunch(index).GetGMWeight.ToString + ", " + Lunch(index).GetKCal.ToString + ", " + Lunch(index).GetCarbohyrdates.ToString + ", " + Lunch(index).GetFiber.ToString + ", " + Lunch(index).GetFatSat.ToString + ", " + Lunch(index).GetFatMono.ToString + ", " + Lunch(index).GetFatPoly.ToString + ", " + Lunch(index).GetCholesterol.ToString)
+                    fs.WriteLine(Lunch(index).GetDescription + ", " + Lunch(index).GetGMWeight.ToString + ", " + Lunch(index).GetKCal.ToString + ", " + Lunch(index).GetCarbohyrdates.ToString + ", " + Lunch(index).GetFiber.ToString + ", " + Lunch(index).GetFatSat.ToString + ", " + Lunch(index).GetFatMono.ToString + ", " + Lunch(index).GetFatPoly.ToString + ", " + Lunch(index).GetCholesterol.ToString)
                     LunchTotals(0) += Lunch(index).GetKCal
                     LunchTotals(1) += Lunch(index).GetCarbohyrdates
                     LunchTotals(2) += Lunch(index).GetFiber
@@ -230,16 +228,16 @@ Public Class Form1
                     LunchTotals(6) += Lunch(index).GetCholesterol
 
                 Next index
-                'Add Lunch Totals to CSV FIle
+                'Add Lunch Totals to CSV File
 
                 fs.WriteLine("LunchTotals,, " + LunchTotals(0).ToString + ", " + LunchTotals(1).ToString + ", " + LunchTotals(2).ToString + ", " + LunchTotals(3).ToString + ", " + LunchTotals(4).ToString + ", " + LunchTotals(5).ToString + ", " + LunchTotals(6).ToString)
             End If
 
             fs.WriteLine("Dinner")
             If (Dinnercnt <> 0) Then
-                For index As Integer = Nothing To (Dinnercnt - 1)
+                For index As Integer = 0 To (Dinnercnt - 1)
 
-                    fs.WriteLine(Dinner(index).GetDescription.ToString + ", " + Dinner(index).GetGMWeight.ToString + ", " + Dinner(index).GetKCal.ToString + ", " + Dinner(index).GetCarbohyrdates.ToString + ", " + Dinner(index).GetFiber.ToString + ", " + Dinner(index).GetFatSat.ToString + ", " + Dinner(index).GetFatMono.ToString + ", " + Dinner(index).GetFatPoly.ToString + ", " + Dinner(index).GetCholesterol.ToString)
+                    fs.WriteLine(Dinner(index).GetDescription + ", " + Dinner(index).GetGMWeight.ToString + ", " + Dinner(index).GetKCal.ToString + ", " + Dinner(index).GetCarbohyrdates.ToString + ", " + Dinner(index).GetFiber.ToString + ", " + Dinner(index).GetFatSat.ToString + ", " + Dinner(index).GetFatMono.ToString + ", " + Dinner(index).GetFatPoly.ToString + ", " + Dinner(index).GetCholesterol.ToString)
                     DinnerTotals(0) += Dinner(index).GetKCal
                     DinnerTotals(1) += Dinner(index).GetCarbohyrdates
                     DinnerTotals(2) += Dinner(index).GetFiber
@@ -257,9 +255,9 @@ Public Class Form1
 
             fs.WriteLine("Snack")
             If (Snackcnt <> 0) Then
-                For index As Integer = Nothing To (Snackcnt - 1)
+                For index As Integer = 0 To (Snackcnt - 1)
 
-                    fs.WriteLine(Snack(index).GetDescription.ToString + ", " + Snack(index).GetGMWeight.ToString + ", " + Snack(index).GetKCal.ToString + ", " + Snack(index).GetCarbohyrdates.ToString + ", " + Snack(index).GetFiber.ToString + ", " + Snack(index).GetFatSat.ToString + ", " + Snack(index).GetFatMono.ToString + ", " + Snack(index).GetFatPoly.ToString + ", " + Snack(index).GetCholesterol.ToString)
+                    fs.WriteLine(Snack(index).GetDescription + ", " + Snack(index).GetGMWeight.ToString + ", " + Snack(index).GetKCal.ToString + ", " + Snack(index).GetCarbohyrdates.ToString + ", " + Snack(index).GetFiber.ToString + ", " + Snack(index).GetFatSat.ToString + ", " + Snack(index).GetFatMono.ToString + ", " + Snack(index).GetFatPoly.ToString + ", " + Snack(index).GetCholesterol.ToString)
                     SnackTotals(0) += Snack(index).GetKCal
                     SnackTotals(1) += Snack(index).GetCarbohyrdates
                     SnackTotals(2) += Snack(index).GetFiber
@@ -275,7 +273,7 @@ Public Class Form1
 
             End If
 
-            For index2 As Integer = Nothing To 6
+            For index2 As Integer = 0 To 6
 
                 DayTotals(index2) = BreakfastTotals(index2) + LunchTotals(index2) + DinnerTotals(index2) + SnackTotals(index2)
 
