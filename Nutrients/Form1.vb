@@ -197,19 +197,19 @@ Public Class Form1
                 For index As Integer = 0 To (Breakcnt - 1)
 
                     fs.WriteLine(Breakfast(index).GetDescription + ", " + Breakfast(index).GetGMWeight.ToString + ", " + Breakfast(index).GetKCal.ToString + ", " + Breakfast(index).GetCarbohyrdates.ToString + ", " + Breakfast(index).GetFiber.ToString + ", " + Breakfast(index).GetFatSat.ToString + ", " + Breakfast(index).GetFatMono.ToString + ", " + Breakfast(index).GetFatPoly.ToString + ", " + Breakfast(index).GetCholesterol.ToString)
-                    BreakfastTotals(0) += Breakfast(index).GetKCal
-                    BreakfastTotals(1) += Breakfast(index).GetCarbohyrdates
-                    BreakfastTotals(2) += Breakfast(index).GetFiber
-                    BreakfastTotals(3) += Breakfast(index).GetFatSat
-                    BreakfastTotals(4) += Breakfast(index).GetFatMono
-                    BreakfastTotals(5) += Breakfast(index).GetFatPoly
-                    BreakfastTotals(6) += Breakfast(index).GetCholesterol
+                    BreakfastTotals(NutrientType.Calories) += Breakfast(index).GetKCal
+                    BreakfastTotals(NutrientType.Carbohydrates) += Breakfast(index).GetCarbohyrdates
+                    BreakfastTotals(NutrientType.Fiber) += Breakfast(index).GetFiber
+                    BreakfastTotals(NutrientType.FatSat) += Breakfast(index).GetFatSat
+                    BreakfastTotals(NutrientType.FatMono) += Breakfast(index).GetFatMono
+                    BreakfastTotals(NutrientType.FatPoly) += Breakfast(index).GetFatPoly
+                    BreakfastTotals(NutrientType.Cholesterol) += Breakfast(index).GetCholesterol
 
                 Next index
 
                 'Add Breakfast Totals to CSV File
 
-                fs.WriteLine("BreakfastTotals,, " + BreakfastTotals(0).ToString + ", " + BreakfastTotals(1).ToString + ", " + BreakfastTotals(2).ToString + ", " + BreakfastTotals(3).ToString + ", " + BreakfastTotals(4).ToString + ", " + BreakfastTotals(5).ToString + ", " + BreakfastTotals(6).ToString)
+                fs.WriteLine("BreakfastTotals,, " + BreakfastTotals(NutrientType.Calories).ToString + ", " + BreakfastTotals(NutrientType.Carbohydrates).ToString + ", " + BreakfastTotals(NutrientType.Fiber).ToString + ", " + BreakfastTotals(NutrientType.FatSat).ToString + ", " + BreakfastTotals(NutrientType.FatMono).ToString + ", " + BreakfastTotals(NutrientType.FatPoly).ToString + ", " + BreakfastTotals(NutrientType.Cholesterol).ToString)
 
             End If
 
@@ -219,18 +219,18 @@ Public Class Form1
                 For index As Integer = 0 To (Lunchcnt - 1)
 
                     fs.WriteLine(Lunch(index).GetDescription + ", " + Lunch(index).GetGMWeight.ToString + ", " + Lunch(index).GetKCal.ToString + ", " + Lunch(index).GetCarbohyrdates.ToString + ", " + Lunch(index).GetFiber.ToString + ", " + Lunch(index).GetFatSat.ToString + ", " + Lunch(index).GetFatMono.ToString + ", " + Lunch(index).GetFatPoly.ToString + ", " + Lunch(index).GetCholesterol.ToString)
-                    LunchTotals(0) += Lunch(index).GetKCal
-                    LunchTotals(1) += Lunch(index).GetCarbohyrdates
-                    LunchTotals(2) += Lunch(index).GetFiber
-                    LunchTotals(3) += Lunch(index).GetFatSat
-                    LunchTotals(4) += Lunch(index).GetFatMono
-                    LunchTotals(5) += Lunch(index).GetFatPoly
-                    LunchTotals(6) += Lunch(index).GetCholesterol
+                    LunchTotals(NutrientType.Calories) += Lunch(index).GetKCal
+                    LunchTotals(NutrientType.Carbohydrates) += Lunch(index).GetCarbohyrdates
+                    LunchTotals(NutrientType.Fiber) += Lunch(index).GetFiber
+                    LunchTotals(NutrientType.FatSat) += Lunch(index).GetFatSat
+                    LunchTotals(NutrientType.FatMono) += Lunch(index).GetFatMono
+                    LunchTotals(NutrientType.FatPoly) += Lunch(index).GetFatPoly
+                    LunchTotals(NutrientType.Cholesterol) += Lunch(index).GetCholesterol
 
                 Next index
                 'Add Lunch Totals to CSV File
 
-                fs.WriteLine("LunchTotals,, " + LunchTotals(0).ToString + ", " + LunchTotals(1).ToString + ", " + LunchTotals(2).ToString + ", " + LunchTotals(3).ToString + ", " + LunchTotals(4).ToString + ", " + LunchTotals(5).ToString + ", " + LunchTotals(6).ToString)
+                fs.WriteLine("LunchTotals,, " + LunchTotals(NutrientType.Calories).ToString + ", " + LunchTotals(NutrientType.Carbohydrates).ToString + ", " + LunchTotals(NutrientType.Fiber).ToString + ", " + LunchTotals(NutrientType.FatSat).ToString + ", " + LunchTotals(NutrientType.FatMono).ToString + ", " + LunchTotals(NutrientType.FatPoly).ToString + ", " + LunchTotals(NutrientType.Cholesterol).ToString)
             End If
 
             fs.WriteLine("Dinner")
@@ -238,18 +238,18 @@ Public Class Form1
                 For index As Integer = 0 To (Dinnercnt - 1)
 
                     fs.WriteLine(Dinner(index).GetDescription + ", " + Dinner(index).GetGMWeight.ToString + ", " + Dinner(index).GetKCal.ToString + ", " + Dinner(index).GetCarbohyrdates.ToString + ", " + Dinner(index).GetFiber.ToString + ", " + Dinner(index).GetFatSat.ToString + ", " + Dinner(index).GetFatMono.ToString + ", " + Dinner(index).GetFatPoly.ToString + ", " + Dinner(index).GetCholesterol.ToString)
-                    DinnerTotals(0) += Dinner(index).GetKCal
-                    DinnerTotals(1) += Dinner(index).GetCarbohyrdates
-                    DinnerTotals(2) += Dinner(index).GetFiber
-                    DinnerTotals(3) += Dinner(index).GetFatSat
-                    DinnerTotals(4) += Dinner(index).GetFatMono
-                    DinnerTotals(5) += Dinner(index).GetFatPoly
-                    DinnerTotals(6) += Dinner(index).GetCholesterol
+                    DinnerTotals(NutrientType.Calories) += Dinner(index).GetKCal
+                    DinnerTotals(NutrientType.Carbohydrates) += Dinner(index).GetCarbohyrdates
+                    DinnerTotals(NutrientType.Fiber) += Dinner(index).GetFiber
+                    DinnerTotals(NutrientType.FatSat) += Dinner(index).GetFatSat
+                    DinnerTotals(NutrientType.FatMono) += Dinner(index).GetFatMono
+                    DinnerTotals(NutrientType.FatPoly) += Dinner(index).GetFatPoly
+                    DinnerTotals(NutrientType.Cholesterol) += Dinner(index).GetCholesterol
 
                 Next index
                 'Add Dinner Totals to CSV File
 
-                fs.WriteLine("DinnerTotals,, " + DinnerTotals(0).ToString + ", " + DinnerTotals(1).ToString + ", " + DinnerTotals(2).ToString + ", " + DinnerTotals(3).ToString + ", " + DinnerTotals(4).ToString + ", " + DinnerTotals(5).ToString + ", " + DinnerTotals(6).ToString)
+                fs.WriteLine("DinnerTotals,, " + DinnerTotals(NutrientType.Calories).ToString + ", " + DinnerTotals(NutrientType.Carbohydrates).ToString + ", " + DinnerTotals(NutrientType.Fiber).ToString + ", " + DinnerTotals(NutrientType.FatSat).ToString + ", " + DinnerTotals(NutrientType.FatMono).ToString + ", " + DinnerTotals(NutrientType.FatPoly).ToString + ", " + DinnerTotals(NutrientType.Cholesterol).ToString)
 
             End If
 
@@ -258,18 +258,18 @@ Public Class Form1
                 For index As Integer = 0 To (Snackcnt - 1)
 
                     fs.WriteLine(Snack(index).GetDescription + ", " + Snack(index).GetGMWeight.ToString + ", " + Snack(index).GetKCal.ToString + ", " + Snack(index).GetCarbohyrdates.ToString + ", " + Snack(index).GetFiber.ToString + ", " + Snack(index).GetFatSat.ToString + ", " + Snack(index).GetFatMono.ToString + ", " + Snack(index).GetFatPoly.ToString + ", " + Snack(index).GetCholesterol.ToString)
-                    SnackTotals(0) += Snack(index).GetKCal
-                    SnackTotals(1) += Snack(index).GetCarbohyrdates
-                    SnackTotals(2) += Snack(index).GetFiber
-                    SnackTotals(3) += Snack(index).GetFatSat
-                    SnackTotals(4) += Snack(index).GetFatMono
-                    SnackTotals(5) += Snack(index).GetFatPoly
-                    SnackTotals(6) += Snack(index).GetCholesterol
+                    SnackTotals(NutrientType.Calories) += Snack(index).GetKCal
+                    SnackTotals(NutrientType.Carbohydrates) += Snack(index).GetCarbohyrdates
+                    SnackTotals(NutrientType.Fiber) += Snack(index).GetFiber
+                    SnackTotals(NutrientType.FatSat) += Snack(index).GetFatSat
+                    SnackTotals(NutrientType.FatMono) += Snack(index).GetFatMono
+                    SnackTotals(NutrientType.FatPoly) += Snack(index).GetFatPoly
+                    SnackTotals(NutrientType.Cholesterol) += Snack(index).GetCholesterol
 
                 Next index
                 'Add Snack Totals to CSV File
 
-                fs.WriteLine("SnackTotals,, " + SnackTotals(0).ToString + ", " + SnackTotals(1).ToString + ", " + SnackTotals(2).ToString + ", " + SnackTotals(3).ToString + ", " + SnackTotals(4).ToString + ", " + SnackTotals(5).ToString + ", " + SnackTotals(6).ToString)
+                fs.WriteLine("SnackTotals,, " + SnackTotals(NutrientType.Calories).ToString + ", " + SnackTotals(NutrientType.Carbohydrates).ToString + ", " + SnackTotals(NutrientType.Fiber).ToString + ", " + SnackTotals(NutrientType.FatSat).ToString + ", " + SnackTotals(NutrientType.FatMono).ToString + ", " + SnackTotals(NutrientType.FatPoly).ToString + ", " + SnackTotals(NutrientType.Cholesterol).ToString)
 
             End If
 
@@ -281,7 +281,7 @@ Public Class Form1
 
             ' The empty second field leaves GramWeight blank, so each total lines up under its
             ' header column.
-            fs.WriteLine("DayTotals,, " + DayTotals(0).ToString + ", " + DayTotals(1).ToString + ", " + DayTotals(2).ToString + ", " + DayTotals(3).ToString + ", " + DayTotals(4).ToString + ", " + DayTotals(5).ToString + ", " + DayTotals(6).ToString)
+            fs.WriteLine("DayTotals,, " + DayTotals(NutrientType.Calories).ToString + ", " + DayTotals(NutrientType.Carbohydrates).ToString + ", " + DayTotals(NutrientType.Fiber).ToString + ", " + DayTotals(NutrientType.FatSat).ToString + ", " + DayTotals(NutrientType.FatMono).ToString + ", " + DayTotals(NutrientType.FatPoly).ToString + ", " + DayTotals(NutrientType.Cholesterol).ToString)
 
 
         Catch ex As Exception
