@@ -42,7 +42,7 @@ Public Class Food
         Return KCal
     End Function
 
-    Public Function GetCarbohyrdates() As Double
+    Public Function GetCarbohydrates() As Double
         Return Carbohydrates
     End Function
 

@@ -196,9 +196,9 @@ Public Class Form1
                 ' The loop runs from the first slot to the last filled one.
                 For index As Integer = 0 To (Breakcnt - 1)
 
-                    fs.WriteLine(Breakfast(index).GetDescription + ", " + Breakfast(index).GetGMWeight.ToString + ", " + Breakfast(index).GetKCal.ToString + ", " + Breakfast(index).GetCarbohyrdates.ToString + ", " + Breakfast(index).GetFiber.ToString + ", " + Breakfast(index).GetFatSat.ToString + ", " + Breakfast(index).GetFatMono.ToString + ", " + Breakfast(index).GetFatPoly.ToString + ", " + Breakfast(index).GetCholesterol.ToString)
+                    fs.WriteLine(Breakfast(index).GetDescription + ", " + Breakfast(index).GetGMWeight.ToString + ", " + Breakfast(index).GetKCal.ToString + ", " + Breakfast(index).GetCarbohydrates.ToString + ", " + Breakfast(index).GetFiber.ToString + ", " + Breakfast(index).GetFatSat.ToString + ", " + Breakfast(index).GetFatMono.ToString + ", " + Breakfast(index).GetFatPoly.ToString + ", " + Breakfast(index).GetCholesterol.ToString)
                     BreakfastTotals(NutrientType.Calories) += Breakfast(index).GetKCal
-                    BreakfastTotals(NutrientType.Carbohydrates) += Breakfast(index).GetCarbohyrdates
+                    BreakfastTotals(NutrientType.Carbohydrates) += Breakfast(index).GetCarbohydrates
                     BreakfastTotals(NutrientType.Fiber) += Breakfast(index).GetFiber
                     BreakfastTotals(NutrientType.FatSat) += Breakfast(index).GetFatSat
                     BreakfastTotals(NutrientType.FatMono) += Breakfast(index).GetFatMono
@@ -218,9 +218,9 @@ Public Class Form1
             If (Lunchcnt <> 0) Then
                 For index As Integer = 0 To (Lunchcnt - 1)
 
-                    fs.WriteLine(Lunch(index).GetDescription + ", " + Lunch(index).GetGMWeight.ToString + ", " + Lunch(index).GetKCal.ToString + ", " + Lunch(index).GetCarbohyrdates.ToString + ", " + Lunch(index).GetFiber.ToString + ", " + Lunch(index).GetFatSat.ToString + ", " + Lunch(index).GetFatMono.ToString + ", " + Lunch(index).GetFatPoly.ToString + ", " + Lunch(index).GetCholesterol.ToString)
+                    fs.WriteLine(Lunch(index).GetDescription + ", " + Lunch(index).GetGMWeight.ToString + ", " + Lunch(index).GetKCal.ToString + ", " + Lunch(index).GetCarbohydrates.ToString + ", " + Lunch(index).GetFiber.ToString + ", " + Lunch(index).GetFatSat.ToString + ", " + Lunch(index).GetFatMono.ToString + ", " + Lunch(index).GetFatPoly.ToString + ", " + Lunch(index).GetCholesterol.ToString)
                     LunchTotals(NutrientType.Calories) += Lunch(index).GetKCal
-                    LunchTotals(NutrientType.Carbohydrates) += Lunch(index).GetCarbohyrdates
+                    LunchTotals(NutrientType.Carbohydrates) += Lunch(index).GetCarbohydrates
                     LunchTotals(NutrientType.Fiber) += Lunch(index).GetFiber
                     LunchTotals(NutrientType.FatSat) += Lunch(index).GetFatSat
                     LunchTotals(NutrientType.FatMono) += Lunch(index).GetFatMono
@@ -237,9 +237,9 @@ Public Class Form1
             If (Dinnercnt <> 0) Then
                 For index As Integer = 0 To (Dinnercnt - 1)
 
-                    fs.WriteLine(Dinner(index).GetDescription + ", " + Dinner(index).GetGMWeight.ToString + ", " + Dinner(index).GetKCal.ToString + ", " + Dinner(index).GetCarbohyrdates.ToString + ", " + Dinner(index).GetFiber.ToString + ", " + Dinner(index).GetFatSat.ToString + ", " + Dinner(index).GetFatMono.ToString + ", " + Dinner(index).GetFatPoly.ToString + ", " + Dinner(index).GetCholesterol.ToString)
+                    fs.WriteLine(Dinner(index).GetDescription + ", " + Dinner(index).GetGMWeight.ToString + ", " + Dinner(index).GetKCal.ToString + ", " + Dinner(index).GetCarbohydrates.ToString + ", " + Dinner(index).GetFiber.ToString + ", " + Dinner(index).GetFatSat.ToString + ", " + Dinner(index).GetFatMono.ToString + ", " + Dinner(index).GetFatPoly.ToString + ", " + Dinner(index).GetCholesterol.ToString)
                     DinnerTotals(NutrientType.Calories) += Dinner(index).GetKCal
-                    DinnerTotals(NutrientType.Carbohydrates) += Dinner(index).GetCarbohyrdates
+                    DinnerTotals(NutrientType.Carbohydrates) += Dinner(index).GetCarbohydrates
                     DinnerTotals(NutrientType.Fiber) += Dinner(index).GetFiber
                     DinnerTotals(NutrientType.FatSat) += Dinner(index).GetFatSat
                     DinnerTotals(NutrientType.FatMono) += Dinner(index).GetFatMono
@@ -257,9 +257,9 @@ Public Class Form1
             If (Snackcnt <> 0) Then
                 For index As Integer = 0 To (Snackcnt - 1)
 
-                    fs.WriteLine(Snack(index).GetDescription + ", " + Snack(index).GetGMWeight.ToString + ", " + Snack(index).GetKCal.ToString + ", " + Snack(index).GetCarbohyrdates.ToString + ", " + Snack(index).GetFiber.ToString + ", " + Snack(index).GetFatSat.ToString + ", " + Snack(index).GetFatMono.ToString + ", " + Snack(index).GetFatPoly.ToString + ", " + Snack(index).GetCholesterol.ToString)
+                    fs.WriteLine(Snack(index).GetDescription + ", " + Snack(index).GetGMWeight.ToString + ", " + Snack(index).GetKCal.ToString + ", " + Snack(index).GetCarbohydrates.ToString + ", " + Snack(index).GetFiber.ToString + ", " + Snack(index).GetFatSat.ToString + ", " + Snack(index).GetFatMono.ToString + ", " + Snack(index).GetFatPoly.ToString + ", " + Snack(index).GetCholesterol.ToString)
                     SnackTotals(NutrientType.Calories) += Snack(index).GetKCal
-                    SnackTotals(NutrientType.Carbohydrates) += Snack(index).GetCarbohyrdates
+                    SnackTotals(NutrientType.Carbohydrates) += Snack(index).GetCarbohydrates
                     SnackTotals(NutrientType.Fiber) += Snack(index).GetFiber
                     SnackTotals(NutrientType.FatSat) += Snack(index).GetFatSat
                     SnackTotals(NutrientType.FatMono) += Snack(index).GetFatMono
